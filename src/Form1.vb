@@ -36,8 +36,11 @@ Public Class Form1
                 g.FillRectangle(sb, re2)
             Case 3
                 ' The FontFamily constructor throws if this font is not installed.
-                Dim font1 As New Font(New FontFamily("標楷體"), 24, FontStyle.Bold)
+                Dim family1 As New FontFamily("標楷體")
+                Dim font1 As New Font(family1, 24, FontStyle.Bold)
                 g.DrawString("歡迎使用GDI+繪圖", font1, sb, 20, 50)
+                font1.Dispose()
+                family1.Dispose()
             Case 4
                 Dim p1(2) As Point
                 p1(0) = New Point(20, 250)
@@ -90,10 +93,13 @@ Public Class Form1
                     ' Rnd is in [0, 1), so points stay within 400 x 300, inside the 445 x 335 box.
                     ax(step1) = 400 * Rnd() : ay(step1) = 300 * Rnd()
                     g.DrawEllipse(p, ax(step1), ay(step1), 2, 2)
-                    Dim font1 As New Font(New FontFamily("Arial"), 12, FontStyle.Bold)
+                    Dim family1 As New FontFamily("Arial")
+                    Dim font1 As New Font(family1, 12, FontStyle.Bold)
                     ' Str puts a leading space before non-negative numbers, so labels read " 0" to
                     ' " 3".
                     g.DrawString(Str(step1), font1, sb, ax(step1), ay(step1))
+                    font1.Dispose()
+                    family1.Dispose()
                 Next
                 Dim p1(3) As Point
                 p1(0) = New Point(CInt(ax(0)), CInt(ay(0)))
@@ -110,8 +116,11 @@ Public Class Form1
                 For step1 = 0 To 4
                     ax(step1) = 400 * Rnd() : ay(step1) = 300 * Rnd()
                     g.DrawEllipse(p, ax(step1), ay(step1), 2, 2)
-                    Dim font1 As New Font(New FontFamily("Arial"), 12, FontStyle.Bold)
+                    Dim family1 As New FontFamily("Arial")
+                    Dim font1 As New Font(family1, 12, FontStyle.Bold)
                     g.DrawString(Str(step1), font1, sb, ax(step1), ay(step1))
+                    font1.Dispose()
+                    family1.Dispose()
                 Next
                 Dim p1(4) As Point
                 p1(0) = New Point(CInt(ax(0)), CInt(ay(0)))
@@ -122,12 +131,16 @@ Public Class Form1
                 '點數陣列-連續曲線
                 g.DrawCurve(p, p1)
         End Select
+        p.Dispose()
+        sb.Dispose()
+        g.Dispose()
 
     End Sub
 
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim g As Graphics = PictureBox1.CreateGraphics
         g.Clear(Color.White)
+        g.Dispose()
     End Sub
 
     ''' <summary>
