@@ -8,7 +8,7 @@ Public Class Form1
         Dim i As Integer
         Dim p As New Pen(TheColor, 2)
         Dim sb As New SolidBrush(TheColor)
-        Dim x1, x2, y1, y2 As Integer
+        Dim x2, y2 As Integer
         ' Width and Height include the 3D border, so the diagonals run corner to corner of the
         ' outer box.
         x2 = PictureBox1.Width
