@@ -107,7 +107,7 @@ Public Class Form1
                 p1(2) = New Point(CInt(ax(2)), CInt(ay(2)))
                 p1(3) = New Point(CInt(ax(3)), CInt(ay(3)))
                 '調整控制點數及座標值，可得到不同的曲線
-                g.DrawBezier(p, New Point(CInt(ax(0)), CInt(ay(0))), New Point(CInt(ax(1)), CInt(ay(1))), New Point(CInt(ax(2)), CInt(ay(2))), New Point(CInt(ax(3)), CInt(ay(3))))
+                g.DrawBezier(p, p1(0), p1(1), p1(2), p1(3))
             Case 10
                 Dim ax(4) As Single
                 Dim ay(4) As Single
